@@ -1,0 +1,6 @@
+Public Class FenExo5
+    Private Sub buttonfermer_Click(sender As Object, e As EventArgs) Handles fermer.Click
+        'On ferme la fenêtre
+        Close()
+    End Sub
+End Class
