@@ -28,7 +28,7 @@ Public Class FenExo13
     End Sub
 
     Private Sub TextSomme_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextSomme.KeyPress
-        If Asc(e.KeyChar.ToString()) = Keys.Enter Then ' VB value for the Enter key
+        If Asc(e.KeyChar) = Keys.Enter Then ' VB value for the Enter key
             fermer.Focus()
         End If
     End Sub
